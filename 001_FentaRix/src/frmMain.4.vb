@@ -1,0 +1,123 @@
+Imports System.Windows.Forms
+Imports FentaRix.LibVLC
+
+Partial Public Class frmMain
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    ''' <summary>
+    ''' Reads the shared InfoTag, so a file's tags must already be loaded. Returns Nothing when the
+    ''' track lookup does not succeed.
+    ''' </summary>
+    Public Function GetScrobblerTrack() As LastFmLib.Scrobbler.ScrobblerTrack
+        Dim api As LastFmLib.API20.Tracks.TrackGetInfo = New LastFmLib.API20.Tracks.TrackGetInfo(InfoTag.Tag.FirstPerformer, InfoTag.Tag.Title)
+        api.Start()
+
+        If api.Succeeded = True Then
+            Dim scrobble As LastFmLib.Scrobbler.ScrobblerTrack = New LastFmLib.Scrobbler.ScrobblerTrack(api.Result, LastFmLib.Scrobbler.Structs.TrackSource.Player)
+            With scrobble
+                .Source = LastFmLib.Scrobbler.Structs.TrackSource.Player
+                .Timestamp = New LastFmLib.General.UnixTime(ctlPlayer.TimeGet)
+                .Album = InfoTag.Tag.Album
+                ' Always recorded as track 1.
+                .TrackNumber = 1
+                .Rating = LastFmLib.Scrobbler.Structs.TrackRating.Normal
+            End With
+
+            Return scrobble
+        End If
+
+        Return Nothing
+    End Function
+
+    Public Function RunDiscogsAPIFunction(ByVal strURL As String) As String
+
+
+        ' On any failure the exception message and stack trace are returned as the result instead
+        ' of being thrown.
+        Try
+            Dim WC As New Net.WebClient
+            WC.Headers.Add(Net.HttpRequestHeader.AcceptEncoding, "gzip")
+            WC.Proxy = Nothing '- seems to reduce the time it takes to download page from over 3000ms to around 100 on some systems.
+            Dim original As IO.Stream = WC.OpenRead(strURL)
+            Dim unzipped As IO.Stream = New IO.Compression.GZipStream(original, IO.Compression.CompressionMode.Decompress, False)
+
+            Dim reader As New IO.StreamReader(unzipped)
+            Dim source As String = reader.ReadToEnd
+            reader.Close()
+            Return source
+        Catch ex As Exception
+            Return ex.Message & vbCrLf & ex.StackTrace
+        End Try
+
+    End Function
+
+    Public Function MusicBrainzLookup(ByVal strArtist As String)
+
+        Return Nothing
+
+
+    End Function
+
+    Private Sub btnAdvOpenMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdvOpenMenu.Click
+        frmAdvOpen.ShowDialog()
+    End Sub
+
+    Private Sub btnPrvTrack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrvTrack.Click
+        ctlPlayer.PlaylistPrevious()
+    End Sub
+
+    Private Sub btnNextTrack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextTrack.Click
+        ctlPlayer.PlaylistNext()
+    End Sub
+
+    Private Sub btnPlaySlower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlaySlower.Click
+        ctlPlayer.SpeedSlower()
+    End Sub
+
+    Private Sub btnPlayFaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlayFaster.Click
+        ctlPlayer.SpeedFaster()
+    End Sub
+
+    Private Sub btnOpenDisc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenDisc.Click
+        ' The tab is chosen before ShowDialog, which blocks until the dialog closes.
+        frmAdvOpen.LoadTab(1)
+        frmAdvOpen.ShowDialog()
+    End Sub
+
+    Private Sub btnOpenNetworkMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenNetworkMenu.Click
+        frmAdvOpen.LoadTab(2)
+        frmAdvOpen.ShowDialog()
+    End Sub
+
+    Private Sub btnOpenFolderMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFolderMenu.Click
+        Dim frm As Integer = diaOpenFolder.ShowDialog
+
+        ' Only Cancel aborts. Any other result sets PlayFolder before OpnFile runs, so the flag is
+        ' already in effect during that call.
+        If frm = System.Windows.Forms.DialogResult.Cancel Then
+            Exit Sub
+        Else
+            PlayFolder = True
+            OpnFile(diaOpenFolder.SelectedPath)
+        End If
+    End Sub
+
+    Public Function GetAppVersion(Optional ByVal format As String = "v[M].[m].[b]") As String
+        Dim appVersion As String
+        With My.Application.Info
+
+            appVersion = format.Replace("[M]", .Version.Major.ToString())
+            appVersion = appVersion.Replace("[m]", .Version.Minor.ToString())
+            appVersion = appVersion.Replace("[b]", .Version.Build.ToString())
+            appVersion = appVersion.Replace("[r]", .Version.Revision.ToString())
+        End With
+        Return appVersion
+    End Function
+
+    Private Structure COPYDATASTRUCT
+        Public dwData As Integer
+        Public cbData As Integer
+        Public lpData As Integer
+    End Structure
+
+End Class

@@ -1,0 +1,86 @@
+namespace RalveDorr.My
+{
+    using Microsoft.VisualBasic;
+    using Microsoft.VisualBasic.ApplicationServices;
+    using Microsoft.VisualBasic.CompilerServices;
+    using System;
+    using System.CodeDom.Compiler;
+    using System.ComponentModel;
+    using System.Configuration;
+    using System.Diagnostics;
+    using System.Runtime.CompilerServices;
+    using System.Threading;
+
+    [EditorBrowsable(EditorBrowsableState.Advanced), GeneratedCode("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "9.0.0.0")]
+    internal sealed class MySettings : ApplicationSettingsBase
+    {
+        private static bool addedHandler;
+        /// <summary>
+        /// The shared instance is wrapped by SettingsBase.Synchronized so property access from
+        /// several threads is serialized.
+        /// </summary>
+        private static MySettings defaultInstance = ((MySettings) SettingsBase.Synchronized(new MySettings()));
+        private static object addedHandlerLockObject = RuntimeHelpers.GetObjectValue(new object());
+
+        public MySettings()
+        {
+        }
+
+        [DebuggerNonUserCode, EditorBrowsable(EditorBrowsableState.Advanced)]
+        private static void AutoSaveSettings(object sender, EventArgs e)
+        {
+            // Saving only happens when the application is set to save settings on exit.
+            if (MyProject.Application.SaveMySettingsOnExit)
+            {
+                MySettingsProperty.Settings.Save();
+            }
+        }
+
+        public static MySettings Default
+        {
+            get
+            {
+                // Double-checked test: the unlocked check skips the lock once the handler exists,
+                // and the locked check stops two threads from both subscribing.
+                if (!addedHandler)
+                {
+                    object addedHandlerLockObject = RalveDorr.My.MySettings.addedHandlerLockObject;
+                    ObjectFlowControl.CheckForSyncLockOnValueType(addedHandlerLockObject);
+                    Monitor.Enter(addedHandlerLockObject);
+                    try
+                    {
+                        if (!addedHandler)
+                        {
+                            // Subscribing once to Shutdown makes settings save on exit; a second
+                            // subscription would save twice.
+                            MyProject.Application.Shutdown += new ShutdownEventHandler(RalveDorr.My.MySettings.AutoSaveSettings);
+                            addedHandler = true;
+                        }
+                    }
+                    finally
+                    {
+                        Monitor.Exit(addedHandlerLockObject);
+                    }
+                }
+                return defaultInstance;
+            }
+        }
+
+        /// <summary>
+        /// Roaming, user-scoped, and true until something stores false, so a fresh profile reports
+        /// a first run.
+        /// </summary>
+        [DebuggerNonUserCode, SettingsManageability(SettingsManageability.Roaming), UserScopedSetting, DefaultSettingValue("True")]
+        public bool FirstRun
+        {
+            get
+            {
+                return Conversions.ToBoolean(this["FirstRun"]);
+            }
+            set
+            {
+                this["FirstRun"] = value;
+            }
+        }
+    }
+}
