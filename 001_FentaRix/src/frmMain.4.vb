@@ -114,6 +114,85 @@ Partial Public Class frmMain
         Return appVersion
     End Function
 
+    ''' <summary>
+    ''' Clears the playlist and plays the target: a file, a URL, or with PlayFolder set every file of
+    ''' that folder. A local file's tags are read into InfoTag for the Player tab and the scrobbler.
+    ''' </summary>
+    Public Sub OpnFile(ByVal strFile As String)
+        Dim targets As New List(Of String)
+        If PlayFolder Then
+            PlayFolder = False
+            targets.AddRange(IO.Directory.GetFiles(strFile).OrderBy(Function(f) f))
+        Else
+            targets.Add(strFile)
+        End If
+
+        InfoTag = Nothing
+        TagLoc = Nothing
+        If targets.Count > 0 AndAlso Not targets(0).Contains("://") Then
+            Try
+                TagLoc = targets(0)
+                InfoTag = TagLib.File.Create(TagLoc)
+            Catch ex As TagLib.UnsupportedFormatException
+                ' Not a format TagLib reads; the player may still play it.
+            Catch ex As Exception
+                MessageBox.Show("Unable to open " & strFile & vbNewLine & ex.Message, "DaltaNo Open Player", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
+        End If
+
+        ctlPlayer.PlaylistClear()
+        For Each target As String In targets
+            ctlPlayer.AddTarget(target)
+        Next
+        ctlPlayer.Play()
+        PauseCheck = False
+        TrackName = strFile
+
+        If InfoTag IsNot Nothing AndAlso InfoTag.Tag.Title <> "" Then
+            tagFilename.Text = InfoTag.Tag.FirstPerformer & " - " & InfoTag.Tag.Title
+        Else
+            tagFilename.Text = IO.Path.GetFileName(strFile.TrimEnd("\"c, "/"c))
+        End If
+        If My.Settings.MediaInfo = True Then
+            ' A tray icon's text holds at most 63 characters.
+            niControl.Text = Strings.Left(tagFilename.Text & " - DaltaNo Open Player", 63)
+        End If
+        DurationTimer.Enabled = True
+
+        tabcMain.SelectedTab = tabPlayer
+        tabPlayer_Enter(tabPlayer, EventArgs.Empty)
+    End Sub
+
+    Public Sub StopEvent()
+        ctlPlayer.Stop()
+        DurationTimer.Enabled = False
+        PauseCheck = False
+        tagTime.Text = ""
+        tagFilename.Text = ""
+        sbProcess.Value = 0
+        tagArt.Image = noCoverArt
+        Me.Size = New System.Drawing.Size(617, 195)
+    End Sub
+
+    Private Sub DurationTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DurationTimer.Tick
+        tagTime.Text = FormatTime(ctlPlayer.TimeGet) & " / " & FormatTime(ctlPlayer.Length)
+        sbProcess.Value = CInt(ctlPlayer.Position * sbProcess.Maximum)
+    End Sub
+
+    Private Shared Function FormatTime(ByVal milliseconds As Long) As String
+        Dim seconds As Long = milliseconds \ 1000
+        Return (seconds \ 60) & ":" & (seconds Mod 60).ToString("00")
+    End Function
+
+    Private Sub sbProcess_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sbProcess.Scroll
+        ctlPlayer.Position = CSng(sbProcess.Value / sbProcess.Maximum)
+    End Sub
+
+    Private Sub trackVolume_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles trackVolume.ValueChanged
+        ctlPlayer.Volume = trackVolume.Value
+    End Sub
+
     Private Structure COPYDATASTRUCT
         Public dwData As Integer
         Public cbData As Integer

@@ -82,5 +82,37 @@ namespace RalveDorr.My
                 this["FirstRun"] = value;
             }
         }
+
+        /// <summary>
+        /// The folder on the update server that holds the update's files.
+        /// </summary>
+        [DebuggerNonUserCode, UserScopedSetting, DefaultSettingValue("http://update.example/mediaapp/update/files/")]
+        public string UpdateUrl
+        {
+            get
+            {
+                return Conversions.ToString(this["UpdateUrl"]);
+            }
+            set
+            {
+                this["UpdateUrl"] = value;
+            }
+        }
+
+        /// <summary>
+        /// The update's files, separated by commas, each put into the player's folder.
+        /// </summary>
+        [DebuggerNonUserCode, UserScopedSetting, DefaultSettingValue("FentaRix.exe")]
+        public string UpdateFiles
+        {
+            get
+            {
+                return Conversions.ToString(this["UpdateFiles"]);
+            }
+            set
+            {
+                this["UpdateFiles"] = value;
+            }
+        }
     }
 }

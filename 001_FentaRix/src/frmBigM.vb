@@ -1,0 +1,5 @@
+''' <summary>
+''' The help window, opened from the About box's help button.
+''' </summary>
+Public Class frmBigM
+End Class

@@ -1,0 +1,145 @@
+Imports System.IO
+Imports System.Net
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' One UI thread for every test: the player's forms are its default instances, which belong to the
+''' thread that made them, and their timers and dialogs need that thread's message loop.
+''' </summary>
+Friend Module Ui
+    Private ReadOnly host As Form = StartHost()
+
+    Private Function StartHost() As Form
+        Dim ready As New ManualResetEvent(False)
+        Dim frm As Form = Nothing
+        Dim t As New Thread(Sub()
+                                frm = New Form With {.ShowInTaskbar = False, .Opacity = 0}
+                                Dim unused = frm.Handle
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+        Return frm
+    End Function
+
+    Public Sub [Do](ByVal action As Action)
+        host.Invoke(action)
+    End Sub
+
+    Public Function [Get](Of T)(ByVal func As Func(Of T)) As T
+        Return CType(host.Invoke(func), T)
+    End Function
+
+    ''' <summary>For an action that opens a modal window: returns at once.</summary>
+    Public Sub Post(ByVal action As Action)
+        host.BeginInvoke(action)
+    End Sub
+
+    ''' <summary>Waits until the condition, read on the UI thread, holds.</summary>
+    Public Function WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim until As DateTime = DateTime.Now.AddSeconds(seconds)
+        While DateTime.Now < until
+            If [Get](condition) Then Return True
+            Thread.Sleep(50)
+        End While
+        Return False
+    End Function
+
+    ''' <summary>Waits for an open window whose title holds the text.</summary>
+    Public Function WaitForWindow(ByVal title As String) As Form
+        Dim found As Form = Nothing
+        WaitUntil(Function()
+                      found = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Text.Contains(title))
+                      Return found IsNot Nothing
+                  End Function)
+        Return found
+    End Function
+
+    ''' <summary>Waits for a message box holding the text, closes it and returns its text.</summary>
+    Public Function CloseMessage(ByVal text As String) As String
+        Dim said As String = Nothing
+        WaitUntil(Function()
+                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                          Dim all As String = String.Join(" ", AllText(f))
+                          If f.Visible AndAlso f.Modal AndAlso all.Contains(text) Then
+                              said = all
+                              f.Close()
+                              Return True
+                          End If
+                      Next
+                      Return False
+                  End Function)
+        Return said
+    End Function
+
+    Private Function AllText(ByVal c As Control) As IEnumerable(Of String)
+        Return {c.Text}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) AllText(x)))
+    End Function
+
+    ''' <summary>The main window, shown as the program shows it, with settings fresh and the
+    ''' connection check pointed at a server on this machine. Given settings to change, a new
+    ''' window starts with them.</summary>
+    Public Function MainWindow(Optional ByVal setup As Action(Of FentaRix.My.MySettings) = Nothing) As FentaRix.frmMain
+        Return [Get](Function()
+                         Dim f As FentaRix.frmMain = FentaRix.My.MyProject.Forms.frmMain
+                         If setup IsNot Nothing AndAlso f.Visible Then
+                             f.Close()
+                             f = FentaRix.My.MyProject.Forms.frmMain
+                         End If
+                         If Not f.Visible Then
+                             ResetSettings()
+                             If setup IsNot Nothing Then setup(FentaRix.My.MySettings.Default)
+                             f.Show()
+                         End If
+                         Return f
+                     End Function)
+    End Function
+
+    Public Sub ResetSettings()
+        Dim s = FentaRix.My.MySettings.Default
+        s.Reset()
+        s.ConnectionCheckUrl = Server.Url
+        s.AutoUpdate = False
+        s.Save()
+    End Sub
+
+    Public ReadOnly Property Server As LocalServer = New LocalServer()
+End Module
+
+''' <summary>A web server on 127.0.0.1 answering the paths given to it.</summary>
+Public Class LocalServer
+    Private ReadOnly listener As New HttpListener
+    Public ReadOnly Pages As New Dictionary(Of String, Byte())
+    Public ReadOnly Url As String
+
+    Public Sub New()
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Url = "http://127.0.0.1:" & port & "/"
+        listener.Prefixes.Add(Url)
+        listener.Start()
+        Dim t As New Thread(AddressOf Serve) With {.IsBackground = True}
+        t.Start()
+    End Sub
+
+    Private Sub Serve()
+        While listener.IsListening
+            Dim ctx As HttpListenerContext = listener.GetContext()
+            Dim body As Byte() = Nothing
+            If Pages.TryGetValue(ctx.Request.Url.AbsolutePath, body) Then
+                ctx.Response.ContentLength64 = body.Length
+                ctx.Response.OutputStream.Write(body, 0, body.Length)
+            Else
+                ctx.Response.StatusCode = 404
+            End If
+            ctx.Response.Close()
+        End While
+    End Sub
+End Class
