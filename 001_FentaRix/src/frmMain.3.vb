@@ -277,7 +277,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub btnMute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMute2.Click
         ctlPlayer.VolumeMute()
     End Sub
 

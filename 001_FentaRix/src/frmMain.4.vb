@@ -141,6 +141,9 @@ Partial Public Class frmMain
             End Try
         End If
 
+        ' The Player tab's Enter handler takes the file whose tags it shows from the open dialog.
+        diaOpenFile.FileName = TagLoc
+
         ctlPlayer.PlaylistClear()
         For Each target As String In targets
             ctlPlayer.AddTarget(target)

@@ -60,25 +60,19 @@ Friend Module Ui
         Return found
     End Function
 
-    ''' <summary>Waits for a message box holding the text, closes it and returns its text.</summary>
-    Public Function CloseMessage(ByVal text As String) As String
+    ''' <summary>Waits for a message box with the title, closes it and returns its title and text.</summary>
+    Public Function CloseMessage(ByVal title As String) As String
         Dim said As String = Nothing
         WaitUntil(Function()
-                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                          Dim all As String = String.Join(" ", AllText(f))
-                          If f.Visible AndAlso f.Modal AndAlso all.Contains(text) Then
-                              said = all
-                              f.Close()
-                              Return True
-                          End If
-                      Next
-                      Return False
+                      Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso x.Text = title)
+                      If box Is Nothing Then Return False
+                      ' Mono's message box draws its text itself and keeps it in this field.
+                      Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                      said = box.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(box)))
+                      box.Close()
+                      Return True
                   End Function)
         Return said
-    End Function
-
-    Private Function AllText(ByVal c As Control) As IEnumerable(Of String)
-        Return {c.Text}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) AllText(x)))
     End Function
 
     ''' <summary>The main window, shown as the program shows it, with settings fresh and the
@@ -109,6 +103,26 @@ Friend Module Ui
     End Sub
 
     Public ReadOnly Property Server As LocalServer = New LocalServer()
+
+    ''' <summary>Writes a silent, tagged WAV file of the given length into a new folder.</summary>
+    Public Function MakeSong(ByVal name As String, ByVal artist As String, ByVal title As String, Optional ByVal seconds As Integer = 4, Optional ByVal folder As String = Nothing) As String
+        If folder Is Nothing Then folder = Path.Combine(Path.GetTempPath(), "fentarix-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim file As String = Path.Combine(folder, name)
+        Dim samples As Integer = 8000 * seconds
+        Using w As New BinaryWriter(IO.File.Create(file))
+            w.Write("RIFF".ToCharArray()) : w.Write(36 + samples) : w.Write("WAVEfmt ".ToCharArray())
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+            w.Write("data".ToCharArray()) : w.Write(samples) : w.Write(Enumerable.Repeat(CByte(128), samples).ToArray())
+        End Using
+        Using tagged As TagLib.File = TagLib.File.Create(file)
+            tagged.Tag.Performers = {artist}
+            tagged.Tag.Title = title
+            tagged.Tag.Album = "Album of " & artist
+            tagged.Save()
+        End Using
+        Return file
+    End Function
 End Module
 
 ''' <summary>A web server on 127.0.0.1 answering the paths given to it.</summary>

@@ -1,0 +1,119 @@
+Imports System.IO
+Imports System.Reflection
+
+Public Class PlaybackTests
+    Private ReadOnly f As FentaRix.frmMain = MainWindow()
+
+    Private Sub Open(ByVal target As String)
+        Ui.Do(Sub()
+                  f.diaOpenFile.FileName = target
+                  f.OpnFile(target)
+              End Sub)
+    End Sub
+
+    Private Function Playing() As Boolean
+        Return Ui.Get(Function() f.ctlPlayer.IsPlaying)
+    End Function
+
+    <Fact>
+    Public Sub OpensAndPlaysATaggedFile()
+        Open(MakeSong("one.wav", "Ann Artist", "First Song"))
+        Assert.True(Playing())
+        Assert.Equal("Ann Artist - First Song", Ui.Get(Function() f.tagFilename.Text))
+        Assert.Same(f.tabPlayer, Ui.Get(Function() f.tabcMain.SelectedTab))
+        Assert.True(Ui.WaitUntil(Function() f.tagTime.Text.StartsWith("0:01 / 0:04")), Ui.Get(Function() f.tagTime.Text))
+    End Sub
+
+    <Fact>
+    Public Sub OpensAFolderAndStepsThroughIt()
+        Dim first As String = MakeSong("a.wav", "Ann Artist", "First Song", 30)
+        MakeSong("b.wav", "Bob Band", "Second Song", 30, Path.GetDirectoryName(first))
+        Ui.Do(Sub()
+                  ' What the Open Folder menu does once its dialog gives the folder.
+                  GetType(FentaRix.frmMain).GetField("PlayFolder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, True)
+                  f.OpnFile(Path.GetDirectoryName(first))
+              End Sub)
+        Assert.EndsWith("/a.wav", Ui.Get(Function() f.ctlPlayer.CurrentMrl))
+        Ui.Do(Sub() f.btnNextTrack.PerformClick())
+        Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.CurrentMrl.EndsWith("/b.wav")))
+        Ui.Do(Sub() f.btnPrvTrack.PerformClick())
+        Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.CurrentMrl.EndsWith("/a.wav")))
+    End Sub
+
+    <Fact>
+    Public Sub PausesAndResumes()
+        Open(MakeSong("p.wav", "Ann Artist", "Pause Song", 30))
+        Ui.Do(Sub() f.btnPause.PerformClick())
+        Assert.False(Playing())
+        Assert.False(Ui.Get(Function() f.DurationTimer.Enabled))
+        Dim frozen As Long = Ui.Get(Function() f.ctlPlayer.TimeGet)
+        Threading.Thread.Sleep(600)
+        Assert.Equal(frozen, Ui.Get(Function() f.ctlPlayer.TimeGet))
+        Ui.Do(Sub() f.btnPause.PerformClick())
+        Assert.True(Playing())
+        Assert.True(Ui.Get(Function() f.DurationTimer.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub StopClearsThePlayer()
+        Open(MakeSong("s.wav", "Ann Artist", "Stop Song", 30))
+        Ui.Do(Sub() f.btnStop.PerformClick())
+        Assert.False(Playing())
+        Assert.Equal("", Ui.Get(Function() f.tagFilename.Text))
+        Assert.Equal("", Ui.Get(Function() f.tagTime.Text))
+        Assert.Same(f.noCoverArt, Ui.Get(Function() f.tagArt.Image))
+    End Sub
+
+    <Fact>
+    Public Sub PlaysANetworkStreamFromTheNetworkTab()
+        Server.Pages("/stream/n.wav") = File.ReadAllBytes(MakeSong("n.wav", "Net Artist", "Net Song", 30))
+        Ui.Post(Sub() f.btnOpenNetworkMenu.PerformClick())
+        Dim dlg = CType(WaitForWindow("Open - DaltaNo Open Player"), FentaRix.frmAdvOpen)
+        Ui.Do(Sub()
+                  Assert.Same(dlg.tabNetwork, dlg.tabcAdvOpen.SelectedTab)
+                  dlg.cbProtocol.SelectedIndex = 0
+                  dlg.txtAddress.Text = Server.Url.Substring("http://".Length) & "stream/n.wav"
+                  dlg.btnPlay.PerformClick()
+              End Sub)
+        Assert.Equal(Server.Url & "stream/n.wav", Ui.Get(Function() f.ctlPlayer.CurrentMrl))
+        Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.TimeGet > 0))
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreadableFileSaysSoAndDoesNotPlay()
+        Dim bad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mp3")
+        File.WriteAllBytes(bad, New Byte(4000) {})
+        Ui.Do(Sub() f.btnStop.PerformClick())
+        Ui.Post(Sub() f.OpnFile(bad))
+        Assert.Contains("Unable to open " & bad, CloseMessage("DaltaNo Open Player"))
+        Assert.False(Playing())
+    End Sub
+
+    <Fact>
+    Public Sub VolumeMuteSpeedAndSeekActOnThePlayer()
+        Open(MakeSong("v.wav", "Ann Artist", "Volume Song", 30))
+        Ui.Do(Sub() f.trackVolume.Value = 40)
+        Assert.Equal(40, Ui.Get(Function() f.ctlPlayer.Volume))
+        Ui.Do(Sub() f.btnMute2.PerformClick())
+        Assert.True(Ui.Get(Function() f.ctlPlayer.Muted))
+        Ui.Do(Sub() f.btnPlayFaster.PerformClick())
+        Assert.Equal(2.0F, Ui.Get(Function() f.ctlPlayer.Rate))
+        Ui.Do(Sub() f.btnPlaySlower.PerformClick())
+        Assert.Equal(1.0F, Ui.Get(Function() f.ctlPlayer.Rate))
+        Ui.Do(Sub()
+                  f.sbProcess.Value = 500
+                  GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.sbProcess, {EventArgs.Empty})
+              End Sub)
+        Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.TimeGet >= 15000), Ui.Get(Function() f.ctlPlayer.TimeGet).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub FullscreenShowsTheVideoAndGivesItBack()
+        Open(MakeSong("f.wav", "Ann Artist", "Full Song", 30))
+        Ui.Do(Sub() f.btnFullscreen.PerformClick())
+        Dim full = CType(WaitForWindow("Fullscreen"), FentaRix.frmFscreen)
+        Assert.Same(full, Ui.Get(Function() f.pbPlayer.Parent))
+        Ui.Do(Sub() full.Close())
+        Assert.Same(f.panelBackground, Ui.Get(Function() f.pbPlayer.Parent))
+    End Sub
+End Class
