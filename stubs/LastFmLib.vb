@@ -72,6 +72,7 @@ Namespace LastFmLib
         Public Class SessionManager
             ''' <summary>Writes the current session key to the file.</summary>
             Public Sub Save(ByVal path As String)
+                path = path.Replace("\"c, IO.Path.DirectorySeparatorChar)
                 Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
                 Dim session As Types.SessionData = Settings20.AuthData?.Session
                 File.WriteAllText(path, If(session Is Nothing, "", session.SessionKey))
@@ -79,6 +80,7 @@ Namespace LastFmLib
 
             ''' <summary>Reads a saved session key back into Settings20.AuthData.</summary>
             Public Sub Load(ByVal path As String)
+                path = path.Replace("\"c, IO.Path.DirectorySeparatorChar)
                 If Not File.Exists(path) OrElse Settings20.AuthData Is Nothing Then Exit Sub
                 Dim key As String = File.ReadAllText(path)
                 Settings20.AuthData.Session = If(key = "", Nothing, New Types.SessionData With {.SessionKey = key})

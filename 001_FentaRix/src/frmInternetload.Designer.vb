@@ -57,7 +57,7 @@ Partial Class frmInternetload
         Me.MinimizeBox = False
         Me.Name = "frmInternetload"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "DaltaNo Open Player"
+        Me.Text = "No Internet Connection - DaltaNo Open Player"
         Me.ResumeLayout(False)
 
     End Sub

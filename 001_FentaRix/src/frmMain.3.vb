@@ -130,6 +130,7 @@ Partial Public Class frmMain
             ElseIf My.Settings.MediaRemote = True Then
                 niControl.Visible = True
             End If
+            tsVideoChoice.Visible = My.Settings.VideoChoice
 
             'Runs the Splash screen if /skipnetcheck is not passed
             If My.Application.CommandLineArgs.Contains("/skipnetcheck") = True Then
@@ -216,7 +217,7 @@ Partial Public Class frmMain
         My.Settings.Save()
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, niExit.Click
         Me.Close()
     End Sub
 
@@ -462,7 +463,7 @@ Partial Public Class frmMain
             Windows.Forms.MessageBox.Show("Unable to open Internet Options", "An error has occurred", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub btnKeyboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKeyboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKeyboard.Click
         frmKeyboard.Show()
     End Sub
 
@@ -478,6 +479,109 @@ Partial Public Class frmMain
             .LockSystem = True
             .CustomControl = New ctlActivation
             .Show()
+        End With
+    End Sub
+
+    Private Sub btnOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptions.Click
+        frmOptions.ShowDialog()
+    End Sub
+
+    Private Sub btnAddon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddon.Click
+        frmOptions.tabcOptions.SelectedTab = frmOptions.tabAddons
+        frmOptions.ShowDialog()
+    End Sub
+
+    Private Sub btnEAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEAC.Click, niEAC.Click
+        frmEAC.Show()
+    End Sub
+
+    Private Sub btnMywnplayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMywnplayer.Click
+        frmMywnMusicStreamer.Show()
+    End Sub
+
+    Private Sub btnControlTaskbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnControlTaskbar.Click
+        niControl.Visible = Not niControl.Visible
+        My.Settings.MediaRemote = niControl.Visible
+        My.Settings.Save()
+    End Sub
+
+    Private Sub btnFeedback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFeedback.Click, niFeedBack.Click
+        Try
+            System.Diagnostics.Process.Start("mailto:support+fentarix@vendor.example?subject=DaltaNo Open Player Feedback")
+        Catch ex As Exception
+            Windows.Forms.MessageBox.Show("Unable to open your e-mail program", "An error has occurred", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Times a download of the speed test file and shows the speed in KB/s.
+    ''' </summary>
+    Private Sub btnInternetSpeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInternetSpeed.Click, niInternetSpeed.Click
+        Try
+            Dim WC As New Net.WebClient
+            WC.Proxy = Nothing
+            Dim watch As Stopwatch = Stopwatch.StartNew()
+            Dim data() As Byte = WC.DownloadData(My.Settings.SpeedTestUrl & "?id=" & RandomClass.Next(1000000, 999999999))
+            Dim speed As Double = data.Length / 1024 / Math.Max(watch.Elapsed.TotalSeconds, 0.001)
+            Windows.Forms.MessageBox.Show("Download speed: " & speed.ToString("0.0") & " KB/s", "Internet Speed", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
+        Catch ex As Exception
+            Windows.Forms.MessageBox.Show("The speed test server did not answer", "Internet Speed", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btnYTview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYTview.Click
+        If Not tabcMain.Controls.Contains(tabYouTube) Then
+            tabcMain.Controls.Add(tabYouTube)
+        End If
+        tabcMain.SelectedTab = tabYouTube
+    End Sub
+
+    Private Sub tabYouTube_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabYouTube.Enter
+        Me.Size = New System.Drawing.Size(617, 526)
+    End Sub
+
+    Private Sub tabYouTube_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabYouTube.Leave
+        ' A blank page stops a video that is playing.
+        wbYouTube.Navigate("about:blank")
+    End Sub
+
+    Private Sub tabLyrics_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabLyrics.Enter, btnLyricsRefresh.Click
+        If InfoTag Is Nothing Then Exit Sub
+        wbLyrics.Navigate(String.Format(My.Settings.LyricsUrl, Uri.EscapeDataString(InfoTag.Tag.FirstPerformer & ""), Uri.EscapeDataString(InfoTag.Tag.Title & "")))
+    End Sub
+
+    Private Sub tsVideoChoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsVideoChoice.Click
+        If My.Settings.VideoChoice = True AndAlso InfoTag IsNot Nothing Then
+            wbYouTube.Navigate(String.Format(My.Settings.VideoSearchUrl, Uri.EscapeDataString(My.Settings.VideoPro), Uri.EscapeDataString(InfoTag.Tag.FirstPerformer & " " & InfoTag.Tag.Title)))
+            btnYTview_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub niControl_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles niControl.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
+    End Sub
+
+    Private Sub niCoverart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles niCoverart.Click
+        niControl_DoubleClick(sender, e)
+        tabcMain.SelectedTab = tabPlayer
+    End Sub
+
+    Private Sub niHelpRemote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles niHelpRemote.Click
+        niControl.ShowBalloonTip(10000, "Taskbar Remote", "Right-click this icon to play, pause, stop or open media, go fullscreen or bring up the Enhanced Audio Control. Double-click it to show the player.", ToolTipIcon.Info)
+    End Sub
+
+    Private Sub tagArt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tagArt.Click
+        Dim art As New Form With {.Text = "Cover Art - DaltaNo Open Player", .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .StartPosition = FormStartPosition.CenterParent}
+        art.Controls.Add(New PictureBox With {.Image = tagArt.Image, .SizeMode = PictureBoxSizeMode.AutoSize})
+        art.Show(Me)
+    End Sub
+
+    Private Sub tagFilename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tagFilename.Click
+        If InfoTag Is Nothing Then Exit Sub
+        With InfoTag.Tag
+            Windows.Forms.MessageBox.Show("Title: " & .Title & vbNewLine & "Performer: " & .FirstPerformer & vbNewLine & "Album: " & .Album & vbNewLine & "Year: " & .Year & vbNewLine & "Length: " & InfoTag.Properties.Duration.ToString("m\:ss"), "Track Information", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
         End With
     End Sub
 

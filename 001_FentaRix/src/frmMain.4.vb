@@ -51,9 +51,12 @@ Partial Public Class frmMain
 
     End Function
 
+    ''' <summary>
+    ''' The MusicBrainz web service's answer for the artist, fetched as RunDiscogsAPIFunction fetches.
+    ''' </summary>
     Public Function MusicBrainzLookup(ByVal strArtist As String)
 
-        Return Nothing
+        Return RunDiscogsAPIFunction(String.Format(My.Settings.MusicBrainzUrl, Uri.EscapeDataString(strArtist)))
 
 
     End Function

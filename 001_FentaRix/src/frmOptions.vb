@@ -278,10 +278,12 @@ Public Class frmOptions
         If cbVideoChoice.Checked = True Then
             My.Settings.VideoChoice = True
             My.Settings.Save()
+            frmMain.tsVideoChoice.Visible = True
 
         ElseIf cbVideoChoice.Checked = False Then
             My.Settings.VideoChoice = False
             My.Settings.Save()
+            frmMain.tsVideoChoice.Visible = False
 
         End If
     End Sub

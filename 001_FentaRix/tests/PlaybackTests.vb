@@ -111,7 +111,7 @@ Public Class PlaybackTests
     Public Sub FullscreenShowsTheVideoAndGivesItBack()
         Open(MakeSong("f.wav", "Ann Artist", "Full Song", 30))
         Ui.Do(Sub() f.btnFullscreen.PerformClick())
-        Dim full = CType(WaitForWindow("Fullscreen"), FentaRix.frmFscreen)
+        Dim full = CType(WaitForWindow("Fullscreen - DaltaNo Open Player"), FentaRix.frmFscreen)
         Assert.Same(full, Ui.Get(Function() f.pbPlayer.Parent))
         Ui.Do(Sub() full.Close())
         Assert.Same(f.panelBackground, Ui.Get(Function() f.pbPlayer.Parent))

@@ -14,16 +14,22 @@ Friend Module Ui
     Private Function StartHost() As Form
         Dim ready As New ManualResetEvent(False)
         Dim frm As Form = Nothing
+        Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
-                                frm = New Form With {.ShowInTaskbar = False, .Opacity = 0}
-                                Dim unused = frm.Handle
+                                Try
+                                    frm = New Form With {.ShowInTaskbar = False, .Opacity = 0}
+                                    Dim unused = frm.Handle
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
                                 ready.Set()
-                                Application.Run()
+                                If failure Is Nothing Then Application.Run()
                             End Sub)
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         ready.WaitOne()
+        If failure IsNot Nothing Then Throw New InvalidOperationException("No window can open: is there a display?", failure)
         Return frm
     End Function
 
@@ -50,26 +56,28 @@ Friend Module Ui
         Return False
     End Function
 
-    ''' <summary>Waits for an open window whose title holds the text.</summary>
+    ''' <summary>Waits for an open window with the title.</summary>
     Public Function WaitForWindow(ByVal title As String) As Form
         Dim found As Form = Nothing
         WaitUntil(Function()
-                      found = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Text.Contains(title))
+                      found = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.Text = title)
                       Return found IsNot Nothing
                   End Function)
         Return found
     End Function
 
-    ''' <summary>Waits for a message box with the title, closes it and returns its title and text.</summary>
-    Public Function CloseMessage(ByVal title As String) As String
+    ''' <summary>Waits for a message box with the title (any, given Nothing), answers it with the
+    ''' button named or else closes it, and returns its title and text.</summary>
+    Public Function CloseMessage(ByVal title As String, Optional ByVal answer As String = Nothing) As String
         Dim said As String = Nothing
         WaitUntil(Function()
-                      Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso x.Text = title)
+                      Dim box As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso x.GetType().Name = "MessageBoxForm" AndAlso (title Is Nothing OrElse x.Text = title))
                       If box Is Nothing Then Return False
                       ' Mono's message box draws its text itself and keeps it in this field.
                       Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                       said = box.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(box)))
-                      box.Close()
+                      Dim button As Button = box.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+                      If button IsNot Nothing Then button.PerformClick() Else box.Close()
                       Return True
                   End Function)
         Return said
@@ -87,7 +95,10 @@ Friend Module Ui
                          End If
                          If Not f.Visible Then
                              ResetSettings()
-                             If setup IsNot Nothing Then setup(FentaRix.My.MySettings.Default)
+                             If setup IsNot Nothing Then
+                                 setup(FentaRix.My.MySettings.Default)
+                                 FentaRix.My.MySettings.Default.Save()
+                             End If
                              f.Show()
                          End If
                          Return f
@@ -103,6 +114,15 @@ Friend Module Ui
     End Sub
 
     Public ReadOnly Property Server As LocalServer = New LocalServer()
+
+    ''' <summary>An address on this machine where nothing answers.</summary>
+    Public Function DeadUrl() As String
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Return "http://127.0.0.1:" & port & "/"
+    End Function
 
     ''' <summary>Writes a silent, tagged WAV file of the given length into a new folder.</summary>
     Public Function MakeSong(ByVal name As String, ByVal artist As String, ByVal title As String, Optional ByVal seconds As Integer = 4, Optional ByVal folder As String = Nothing) As String

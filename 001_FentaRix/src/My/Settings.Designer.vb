@@ -342,6 +342,18 @@ Namespace My
                 Me("UpdateUrl") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://media.example/videos/{0}/search?q={1}")>  _
+        Public Property VideoSearchUrl() As String
+            Get
+                Return CType(Me("VideoSearchUrl"),String)
+            End Get
+            Set
+                Me("VideoSearchUrl") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
