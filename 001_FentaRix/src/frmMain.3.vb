@@ -409,8 +409,9 @@ Partial Public Class frmMain
         Try
             Dim RalveDorr As New System.Diagnostics.Process
 
-            RalveDorr.StartInfo.WorkingDirectory = "updater\"
-            RalveDorr.StartInfo.FileName = "RalveDorr.exe"
+            ' The updater lies in the updater folder beside the running player.
+            RalveDorr.StartInfo.WorkingDirectory = IO.Path.Combine(Application.StartupPath, "updater")
+            RalveDorr.StartInfo.FileName = IO.Path.Combine(RalveDorr.StartInfo.WorkingDirectory, "RalveDorr.exe")
             ' The form closes only after the updater has started. If Start throws, the catch below
             ' runs and the form stays open.
             RalveDorr.Start()

@@ -22,14 +22,14 @@ Public Class DialogTests
         Assert.Equal("Copyright © DaltaNo", Ui.Get(Function() about.Controls.Find("txtCopyright", True)(0).Text))
         Assert.True(Ui.Get(Function() about.HelpButton))
         Ui.Post(Sub() Raise(about, "OnHelpButtonClicked", New ComponentModel.CancelEventArgs()))
-        Ui.Do(Sub() WaitForWindow("Help - DaltaNo Open Player").Close())
+        CloseWindow(WaitForWindow("Help - DaltaNo Open Player"))
         Ui.Do(Sub() FentaRix.My.MySettings.Default.ConnectionCheckUrl = DeadUrl())
         Ui.Post(Sub() Raise(about.imgGold, "OnClick", EventArgs.Empty))
-        Ui.Do(Sub() WaitForWindow("No Internet Connection").Close())
+        CloseWindow(WaitForWindow("No Internet Connection"))
         Ui.Do(Sub() FentaRix.My.MySettings.Default.ConnectionCheckUrl = Server.Url)
         Ui.Post(Sub() Raise(about.imgGold, "OnClick", EventArgs.Empty))
-        Ui.Do(Sub() WaitForWindow("Media Security Certificate - DaltaNo Open Player").Close())
-        Ui.Do(Sub() about.Close())
+        CloseWindow(WaitForWindow("Media Security Certificate - DaltaNo Open Player"))
+        CloseWindow(about)
     End Sub
 
     <Fact>
@@ -42,10 +42,8 @@ Public Class DialogTests
         Assert.Same(ComponentFactory.Krypton.Toolkit.KryptonManager.PaletteOffice2007Black, Ui.Get(Function() f.KryptonManager.GlobalPalette))
         Ui.Do(Sub() FentaRix.My.MySettings.Default.Reload())
         Assert.Equal("Graphite", Ui.Get(Function() FentaRix.My.MySettings.Default.Theme))
-        Ui.Do(Sub()
-                  opts.cbTheme.SelectedItem = "Default"
-                  opts.Close()
-              End Sub)
+        Ui.Do(Sub() opts.cbTheme.SelectedItem = "Default")
+        CloseWindow(opts)
     End Sub
 
     <Fact>
@@ -56,7 +54,7 @@ Public Class DialogTests
         Assert.False(Ui.Get(Function() FentaRix.My.MySettings.Default.TabHome))
         Ui.Do(Sub() opts.cbHome.Checked = True)
         Assert.Contains(f.tabHome, Ui.Get(Function() f.tabcMain.TabPages.Cast(Of TabPage).ToList()))
-        Ui.Do(Sub() opts.Close())
+        CloseWindow(opts)
     End Sub
 
     <Fact>
@@ -64,10 +62,10 @@ Public Class DialogTests
         Dim opts = OpenOptions()
         Ui.Post(Sub() opts.cbSendErrorReport.Checked = False)
         CloseMessage("", "No")
-        Assert.False(Ui.Get(Function() FentaRix.My.MySettings.Default.ErrorReporting))
+        Assert.True(WaitUntil(Function() Not FentaRix.My.MySettings.Default.ErrorReporting))
         Ui.Do(Sub() opts.cbSendErrorReport.Checked = True)
         Assert.True(Ui.Get(Function() FentaRix.My.MySettings.Default.ErrorReporting))
-        Ui.Do(Sub() opts.Close())
+        CloseWindow(opts)
     End Sub
 
     <Fact>
@@ -86,7 +84,7 @@ Public Class DialogTests
         Ui.Do(Sub() opts.lbAddons.SelectedItem = "Hello Add-on")
         Ui.Post(Sub() opts.btnTestAddon.PerformClick())
         Assert.Contains("hello | hello.sh" & vbLf & "Add-on Verification: OK", CloseMessage("Add-on Test System").Replace(vbCr, ""))
-        Ui.Do(Sub() opts.Close())
+        CloseWindow(opts)
     End Sub
 
     <Fact>
@@ -97,6 +95,7 @@ Public Class DialogTests
         Dim grant = WaitForWindow("Last.fm - Grant Permission")
         Ui.Do(Sub() CType(grant.Controls("btnAllow"), Button).PerformClick())
         Assert.Contains("successfully granted", CloseMessage(Nothing))
+        Assert.True(WaitUntil(Function() FentaRix.My.MySettings.Default.LastFMSessionKey <> ""))
         Dim key As String = Ui.Get(Function() FentaRix.My.MySettings.Default.LastFMSessionKey)
         Assert.Matches("^[0-9a-f]{32}$", key)
         Dim config As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "DaltaNo", "FentaRix", "lastfm.config")
@@ -104,7 +103,7 @@ Public Class DialogTests
         Ui.Post(Sub() opts.btnLastfmGrant.PerformClick())
         Ui.Do(Sub() CType(WaitForWindow("Last.fm - Grant Permission").Controls("btnDecline"), Button).PerformClick())
         Assert.Contains("Access declined.", CloseMessage(Nothing))
-        Ui.Do(Sub() opts.Close())
+        CloseWindow(opts)
     End Sub
 
     <Fact>
@@ -142,7 +141,7 @@ Public Class DialogTests
         Ui.Post(Sub() f.btnLaunch.PerformClick())
         Dim dlg = WaitForWindow("Media Activation")
         Assert.True(Ui.Get(Function() dlg.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)).OfType(Of FentaRix.ctlActivation).Any()))
-        Ui.Do(Sub() dlg.Close())
+        CloseWindow(dlg)
     End Sub
 
     <Fact>

@@ -10,17 +10,17 @@ Public Class MainMenuTests
         Assert.False(Ui.Get(Function() f.ctlPlayer.IsPlaying))
         Ui.Do(Sub() eac.trackVolume.Value = 30)
         Assert.Equal(30, Ui.Get(Function() f.ctlPlayer.Volume))
-        Ui.Do(Sub() eac.Close())
+        CloseWindow(eac)
     End Sub
 
     <Fact>
     Public Sub StreamerAndKeyboardOpen()
         Ui.Do(Sub() f.btnMywnplayer.PerformClick())
-        Ui.Do(Sub() WaitForWindow("Mywn Music Streamer - DaltaNo Open Player").Close())
+        CloseWindow(WaitForWindow("Mywn Music Streamer - DaltaNo Open Player"))
         Ui.Do(Sub() f.btnKeyboard.PerformClick())
         Dim keys = CType(WaitForWindow("Keyboard - DaltaNo Open Player"), FentaRix.frmKeyboard)
         Assert.Equal(24, Ui.Get(Function() keys.flpKeys.Controls.Count + keys.flpChords.Controls.Count))
-        Ui.Do(Sub() keys.Close())
+        CloseWindow(keys)
     End Sub
 
     <Fact>
@@ -28,7 +28,7 @@ Public Class MainMenuTests
         Ui.Post(Sub() f.btnAddon.PerformClick())
         Dim opts = CType(WaitForWindow("Options - DaltaNo Open Player"), FentaRix.frmOptions)
         Assert.Same(opts.tabAddons, Ui.Get(Function() opts.tabcOptions.SelectedTab))
-        Ui.Do(Sub() opts.Close())
+        CloseWindow(opts)
     End Sub
 
     <Fact>
@@ -70,10 +70,8 @@ Public Class MainMenuTests
                   check.btnCheck.PerformClick()
               End Sub)
         Assert.Equal("No Internet connection detected", Ui.Get(Function() check.lblStatus.Text))
-        Ui.Do(Sub()
-                  check.Close()
-                  FentaRix.My.MySettings.Default.ConnectionCheckUrl = Server.Url
-              End Sub)
+        CloseWindow(check)
+        Ui.Do(Sub() FentaRix.My.MySettings.Default.ConnectionCheckUrl = Server.Url)
     End Sub
 
     <Fact>

@@ -113,7 +113,7 @@ Public Class PlaybackTests
         Ui.Do(Sub() f.btnFullscreen.PerformClick())
         Dim full = CType(WaitForWindow("Fullscreen - DaltaNo Open Player"), FentaRix.frmFscreen)
         Assert.Same(full, Ui.Get(Function() f.pbPlayer.Parent))
-        Ui.Do(Sub() full.Close())
+        CloseWindow(full)
         Assert.Same(f.panelBackground, Ui.Get(Function() f.pbPlayer.Parent))
     End Sub
 End Class

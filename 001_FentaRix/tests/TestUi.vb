@@ -44,6 +44,7 @@ Friend Module Ui
     ''' <summary>For an action that opens a modal window: returns at once.</summary>
     Public Sub Post(ByVal action As Action)
         host.BeginInvoke(action)
+    End Sub)
     End Sub
 
     ''' <summary>Waits until the condition, read on the UI thread, holds.</summary>
@@ -65,6 +66,13 @@ Friend Module Ui
                   End Function)
         Return found
     End Function
+
+    ''' <summary>Closes a window and waits until it is gone.</summary>
+    Public Sub CloseWindow(ByVal window As Form)
+        [Do](Sub() window.Close())
+        ' A dialog counts as shown until its ShowDialog has returned.
+        WaitUntil(Function() Not window.Visible AndAlso Not window.Modal)
+    End Sub
 
     ''' <summary>Waits for a message box with the title (any, given Nothing), answers it with the
     ''' button named or else closes it, and returns its title and text.</summary>
@@ -88,6 +96,10 @@ Friend Module Ui
     ''' window starts with them.</summary>
     Public Function MainWindow(Optional ByVal setup As Action(Of FentaRix.My.MySettings) = Nothing) As FentaRix.frmMain
         Return [Get](Function()
+                         ' Windows a failed test left open go first.
+                         For Each left As Form In Application.OpenForms.Cast(Of Form).ToList()
+                             If left IsNot host AndAlso Not TypeOf left Is FentaRix.frmMain Then left.Close()
+                         Next
                          Dim f As FentaRix.frmMain = FentaRix.My.MyProject.Forms.frmMain
                          If setup IsNot Nothing AndAlso f.Visible Then
                              f.Close()
