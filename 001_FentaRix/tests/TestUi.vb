@@ -44,7 +44,6 @@ Friend Module Ui
     ''' <summary>For an action that opens a modal window: returns at once.</summary>
     Public Sub Post(ByVal action As Action)
         host.BeginInvoke(action)
-    End Sub)
     End Sub
 
     ''' <summary>Waits until the condition, read on the UI thread, holds.</summary>
