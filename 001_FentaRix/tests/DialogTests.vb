@@ -89,6 +89,10 @@ Public Class DialogTests
 
     <Fact>
     Public Sub LastFmGrantStoresAndSavesTheSession()
+        Ui.Do(Sub()
+                  FentaRix.My.MySettings.Default.LastFMSessionKey = ""
+                  FentaRix.My.MySettings.Default.Save()
+              End Sub)
         Dim opts = OpenOptions()
         Ui.Do(Sub() opts.tabcOptions.SelectedTab = opts.tabLastfm)
         Ui.Post(Sub() opts.btnLastfmGrant.PerformClick())

@@ -97,4 +97,15 @@ Public Class MainMenuTests
         Assert.Contains("Performer: Tag Artist", said)
         Assert.Contains("Length: 0:04", said)
     End Sub
+
+    <Fact>
+    Public Sub TrayNowPlayingRestoresThePlayer()
+        Ui.Do(Sub()
+                  f.tabcMain.SelectedTab = f.tabHome
+                  f.WindowState = FormWindowState.Minimized
+                  f.niCoverart.PerformClick()
+              End Sub)
+        Assert.Equal(FormWindowState.Normal, Ui.Get(Function() f.WindowState))
+        Assert.Same(f.tabPlayer, Ui.Get(Function() f.tabcMain.SelectedTab))
+    End Sub
 End Class
