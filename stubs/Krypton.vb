@@ -55,12 +55,6 @@ Namespace ComponentFactory.Krypton.Toolkit
             container.Add(Me)
         End Sub
 
-        Friend Shared ReadOnly Property Current As KryptonPalette
-            Get
-                Return _current
-            End Get
-        End Property
-
         Public Property GlobalPalette As KryptonPalette
             Get
                 Return _current

@@ -32,7 +32,7 @@ namespace RalveDorr
             }
         }
 
-        public static string PlayerFolder
+        private static string PlayerFolder
         {
             get
             {

@@ -31,7 +31,7 @@ namespace RalveDorr.pelvifen
             }
         }
 
-        public static string TargetPath(http_downloaderItem item)
+        private static string TargetPath(http_downloaderItem item)
         {
             string folder = string.IsNullOrEmpty(item.Folder) ? AppDomain.CurrentDomain.BaseDirectory : item.Folder;
             return Path.Combine(folder, item.Filename);
