@@ -54,9 +54,6 @@ Namespace ExceptionHandling
     Public NotInheritable Class HandledExceptionManager
         Public Enum UserErrorDefaultButton
             [Default] = 0
-            Button1 = 1
-            Button2 = 2
-            Button3 = 3
         End Enum
 
         Public Shared Property EmailError As Boolean
@@ -67,10 +64,7 @@ Namespace ExceptionHandling
                 "How this will affect you:" & Environment.NewLine & strHowUserAffected & Environment.NewLine & Environment.NewLine &
                 "What you can do about it:" & Environment.NewLine & strWhatUserCanDo
             If objException IsNot Nothing Then body &= Environment.NewLine & Environment.NewLine & "Details:" & Environment.NewLine & objException.Message
-            Dim first As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1
-            If DefaultButton = UserErrorDefaultButton.Button2 Then first = MessageBoxDefaultButton.Button2
-            If DefaultButton = UserErrorDefaultButton.Button3 Then first = MessageBoxDefaultButton.Button3
-            Return MessageBox.Show(body, Application.ProductName, Buttons, Icon, first)
+            Return MessageBox.Show(body, Application.ProductName, Buttons, Icon, MessageBoxDefaultButton.Button1)
         End Function
     End Class
 

@@ -23,12 +23,9 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonPalette
         Inherits System.ComponentModel.Component
 
-        Public Property BackColor As Color = SystemColors.Control
-        Public Property ButtonColor As Color = SystemColors.ControlLight
-        Public Property TextColor As Color = SystemColors.ControlText
-
-        Public Sub New()
-        End Sub
+        Public ReadOnly Property BackColor As Color
+        Public ReadOnly Property ButtonColor As Color
+        Public ReadOnly Property TextColor As Color
 
         Public Sub New(ByVal back As Color, ByVal button As Color, ByVal text As Color)
             BackColor = back
@@ -47,9 +44,6 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Private Shared _current As KryptonPalette = PaletteSparkleBlue
         Friend Shared Event PaletteChanged As EventHandler
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal container As System.ComponentModel.IContainer)
             container.Add(Me)

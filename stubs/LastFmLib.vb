@@ -40,7 +40,6 @@ Namespace LastFmLib
         Namespace modEnums
             Public Enum RequestMode
                 Synchrone
-                Asynchrone
             End Enum
         End Namespace
 

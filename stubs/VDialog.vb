@@ -7,22 +7,16 @@ Namespace LukeSw.Windows.Forms
         None = 0
         OK = 1
         Cancel = 2
-        Yes = 6
-        No = 7
     End Enum
 
     Public Enum VDialogIcon
         None
-        Information
-        Warning
         [Error]
         Shield
     End Enum
 
     Public Enum VDialogDefaultButton
         Button1
-        Button2
-        Button3
     End Enum
 
     Public Enum VDialogSound
@@ -87,8 +81,6 @@ Namespace LukeSw.Windows.Forms
 
         Private Shared Function IconFor(ByVal kind As VDialogIcon) As Icon
             Select Case kind
-                Case VDialogIcon.Information : Return SystemIcons.Information
-                Case VDialogIcon.Warning : Return SystemIcons.Warning
                 Case VDialogIcon.Error : Return SystemIcons.Error
                 Case VDialogIcon.Shield : Return SystemIcons.Shield
             End Select
