@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.IO;
 using System.Net;
+using System.Reflection;
 using System.Text;
 using System.Threading;
 using RalveDorr.pelvifen;
@@ -80,6 +81,17 @@ public class DownloaderTests : IDisposable
         Assert.Equal("FentaRix.exe", item.Filename);
         Assert.Equal("http://update.example/mediaapp/update/files/FentaRix.exe?id=" + new RalveDorr.updater().randomValue, item.DownloadURL);
         Assert.Throws<Exception>(() => item.DownloadURL = "ftp://update.example/FentaRix.exe");
+
+        // A first run, with no user.config yet (its path is known once a setting is read): the
+        // settings the updater reads and saves on exit keep their defaults.
+        var settings = RalveDorr.My.MySettingsProperty.Settings;
+        _ = settings.UpdateUrl;
+        File.Delete((string)Type.GetType("System.Configuration.CustomizableFileSettingsProvider, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089").GetProperty("UserLocalFullPath", BindingFlags.NonPublic | BindingFlags.Static).GetValue(null));
+        settings.Reload();
+        _ = settings.UpdateUrl;
+        settings.Save();
+        settings.Reload();
+        Assert.Equal("http://update.example/mediaapp/update/files/FentaRix.exe", settings.UpdateUrl + settings.UpdateFiles);
     }
 
     [Fact]

@@ -24,6 +24,15 @@ namespace RalveDorr.My
 
         public MySettings()
         {
+            // Mono's Save() writes a setting that was never assigned in this run as an empty value;
+            // assigning each value to itself makes it write the real one.
+            SettingsSaving += (sender, e) =>
+            {
+                foreach (SettingsPropertyValue value in PropertyValues)
+                {
+                    this[value.Name] = value.PropertyValue;
+                }
+            };
         }
 
         [DebuggerNonUserCode, EditorBrowsable(EditorBrowsableState.Advanced)]
