@@ -32,8 +32,9 @@ Public Class frmEAC
         frmMain.trackVolume.Value = trackVolume.Value
     End Sub
 
-    ' Started alone with /eac, the hidden main window goes with it.
+    ' Started alone with /eac, the program ends with it (the hidden main window is disabled, and
+    ' Mono does not close a disabled window).
     Private Sub frmEAC_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        If My.Application.CommandLineArgs.Contains("/eac") Then frmMain.Close()
+        If My.Application.CommandLineArgs.Contains("/eac") Then Application.Exit()
     End Sub
 End Class

@@ -99,8 +99,8 @@ Partial Public Class frmMain
         'Enables the easter egg if started as /eac
         If My.Application.CommandLineArgs.Contains("/eac") = True Then
             niControl.Visible = False
-            Me.WindowState = FormWindowState.Minimized
             Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
             Me.Enabled = False
             Me.Visible = False
             frmEAC.Show()
@@ -109,8 +109,8 @@ Partial Public Class frmMain
             'Enables the easter egg if started as /MMR
         ElseIf My.Application.CommandLineArgs.Contains("/mmr") = True Then
             niControl.Visible = False
-            Me.WindowState = FormWindowState.Minimized
             Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
             Me.Enabled = False
             Me.Visible = False
             frmMywnMusicStreamer.Show()
