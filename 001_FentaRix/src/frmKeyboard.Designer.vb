@@ -28,17 +28,17 @@ Partial Class frmKeyboard
         '
         Me.flpKeys.Location = New System.Drawing.Point(8, 8)
         Me.flpKeys.Name = "flpKeys"
-        Me.flpKeys.Size = New System.Drawing.Size(540, 60)
+        Me.flpKeys.Size = New System.Drawing.Size(552, 60)
         '
         'flpChords
         '
         Me.flpChords.Location = New System.Drawing.Point(8, 72)
         Me.flpChords.Name = "flpChords"
-        Me.flpChords.Size = New System.Drawing.Size(540, 60)
+        Me.flpChords.Size = New System.Drawing.Size(552, 60)
         '
         'frmKeyboard
         '
-        Me.ClientSize = New System.Drawing.Size(556, 140)
+        Me.ClientSize = New System.Drawing.Size(568, 140)
         Me.Controls.Add(Me.flpKeys)
         Me.Controls.Add(Me.flpChords)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow

@@ -20,6 +20,8 @@ Public Class MainMenuTests
         Ui.Do(Sub() f.btnKeyboard.PerformClick())
         Dim keys = CType(WaitForWindow("Keyboard - DaltaNo Open Player"), FentaRix.frmKeyboard)
         Assert.Equal(24, Ui.Get(Function() keys.flpKeys.Controls.Count + keys.flpChords.Controls.Count))
+        ' No key wraps to a row out of sight.
+        Assert.True(Ui.Get(Function() keys.flpKeys.Controls.Cast(Of Control).Concat(keys.flpChords.Controls.Cast(Of Control)).All(Function(k) k.Bottom <= k.Parent.Height)))
         CloseWindow(keys)
     End Sub
 
