@@ -16,6 +16,9 @@ Public Class frmRalveDor
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         Me.Close()
-        frmMain.btnUpdates.PerformClick()
+        ' The Updates menu closes the player, which it can do only once this dialog and the
+        ' Options dialog that opened it have closed.
+        frmOptions.Close()
+        frmMain.BeginInvoke(New MethodInvoker(AddressOf frmMain.btnUpdates.PerformClick))
     End Sub
 End Class

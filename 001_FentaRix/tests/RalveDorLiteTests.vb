@@ -43,6 +43,7 @@ Public Class RalveDorLiteTests
         Ui.Post(Sub() lite.btnUpdate.PerformClick())
         Assert.Contains("Unable to locate RalveDor", CloseMessage(Nothing))
         Assert.False(Ui.Get(Function() lite.Visible))
-        CloseWindow(WaitForWindow("Options - DaltaNo Open Player"))
+        ' Options closes too, or the player could not close for the updater.
+        Assert.False(Ui.Get(Function() FentaRix.My.MyProject.Forms.frmOptions.Visible))
     End Sub
 End Class
