@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Namespace LibVLC
     ''' <summary>
     ''' The player's engine: a media list player over libvlc. Before Initialize every member does
@@ -17,7 +15,6 @@ Namespace LibVLC
         Private Declare Function libvlc_media_new_path Lib "libvlc" (ByVal instance As IntPtr, ByVal path As String) As IntPtr
         Private Declare Sub libvlc_media_add_option Lib "libvlc" (ByVal md As IntPtr, ByVal options As String)
         Private Declare Sub libvlc_media_release Lib "libvlc" (ByVal md As IntPtr)
-        Private Declare Function libvlc_media_get_mrl Lib "libvlc" (ByVal md As IntPtr) As IntPtr
         Private Declare Sub libvlc_media_list_lock Lib "libvlc" (ByVal ml As IntPtr)
         Private Declare Sub libvlc_media_list_unlock Lib "libvlc" (ByVal ml As IntPtr)
         Private Declare Function libvlc_media_list_add_media Lib "libvlc" (ByVal ml As IntPtr, ByVal md As IntPtr) As Integer
@@ -29,7 +26,6 @@ Namespace LibVLC
         Private Declare Function libvlc_media_list_player_next Lib "libvlc" (ByVal mlp As IntPtr) As Integer
         Private Declare Function libvlc_media_list_player_previous Lib "libvlc" (ByVal mlp As IntPtr) As Integer
         Private Declare Function libvlc_media_player_get_state Lib "libvlc" (ByVal mp As IntPtr) As Integer
-        Private Declare Function libvlc_media_player_get_media Lib "libvlc" (ByVal mp As IntPtr) As IntPtr
         Private Declare Sub libvlc_media_player_set_xwindow Lib "libvlc" (ByVal mp As IntPtr, ByVal drawable As UInteger)
         Private Declare Sub libvlc_media_player_set_hwnd Lib "libvlc" (ByVal mp As IntPtr, ByVal drawable As IntPtr)
         Private Declare Function libvlc_media_player_get_time Lib "libvlc" (ByVal mp As IntPtr) As Long
@@ -156,18 +152,6 @@ Namespace LibVLC
             End Get
         End Property
 
-        ''' <summary>The address of the media being played, or Nothing.</summary>
-        Public ReadOnly Property CurrentMrl() As String
-            Get
-                If player = IntPtr.Zero Then Return Nothing
-                Dim media As IntPtr = libvlc_media_player_get_media(player)
-                If media = IntPtr.Zero Then Return Nothing
-                Dim mrl As String = Marshal.PtrToStringAnsi(libvlc_media_get_mrl(media))
-                libvlc_media_release(media)
-                Return mrl
-            End Get
-        End Property
-
         Public Sub PlaylistNext()
             If listPlayer <> IntPtr.Zero Then libvlc_media_list_player_next(listPlayer) : ApplyAudio()
         End Sub
@@ -200,12 +184,6 @@ Namespace LibVLC
                 volumeLevel = Math.Max(0, Math.Min(100, value))
                 ApplyAudio()
             End Set
-        End Property
-
-        Public ReadOnly Property Muted() As Boolean
-            Get
-                Return isMuted
-            End Get
         End Property
 
         Public Sub VolumeMute()

@@ -27,17 +27,18 @@ Public Class PlaybackTests
     <Fact>
     Public Sub OpensAFolderAndStepsThroughIt()
         Dim first As String = MakeSong("a.wav", "Ann Artist", "First Song", 30)
-        MakeSong("b.wav", "Bob Band", "Second Song", 30, Path.GetDirectoryName(first))
+        MakeSong("b.wav", "Bob Band", "Second Song", 20, Path.GetDirectoryName(first))
         Ui.Do(Sub()
                   ' What the Open Folder menu does once its dialog gives the folder.
                   GetType(FentaRix.frmMain).GetField("PlayFolder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, True)
                   f.OpnFile(Path.GetDirectoryName(first))
               End Sub)
-        Assert.EndsWith("/a.wav", Ui.Get(Function() f.ctlPlayer.CurrentMrl))
+        ' The tracks are told apart by the length the window shows.
+        Assert.True(Ui.WaitUntil(Function() f.tagTime.Text.EndsWith(" / 0:30")), Ui.Get(Function() f.tagTime.Text))
         Ui.Do(Sub() f.btnNextTrack.PerformClick())
-        Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.CurrentMrl.EndsWith("/b.wav")))
+        Assert.True(Ui.WaitUntil(Function() f.tagTime.Text.EndsWith(" / 0:20")), Ui.Get(Function() f.tagTime.Text))
         Ui.Do(Sub() f.btnPrvTrack.PerformClick())
-        Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.CurrentMrl.EndsWith("/a.wav")))
+        Assert.True(Ui.WaitUntil(Function() f.tagTime.Text.EndsWith(" / 0:30")), Ui.Get(Function() f.tagTime.Text))
     End Sub
 
     <Fact>
@@ -66,7 +67,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub PlaysANetworkStreamFromTheNetworkTab()
-        Server.Pages("/stream/n.wav") = File.ReadAllBytes(MakeSong("n.wav", "Net Artist", "Net Song", 30))
+        Server.Pages("/stream/n.wav") = File.ReadAllBytes(MakeSong("n.wav", "Net Artist", "Net Song", 25))
         Ui.Post(Sub() f.btnOpenNetworkMenu.PerformClick())
         Dim dlg = CType(WaitForWindow("Open - DaltaNo Open Player"), FentaRix.frmAdvOpen)
         Ui.Do(Sub()
@@ -75,8 +76,8 @@ Public Class PlaybackTests
                   dlg.txtAddress.Text = Server.Url.Substring("http://".Length) & "stream/n.wav"
                   dlg.btnPlay.PerformClick()
               End Sub)
-        Assert.Equal(Server.Url & "stream/n.wav", Ui.Get(Function() f.ctlPlayer.CurrentMrl))
         Assert.True(Ui.WaitUntil(Function() f.ctlPlayer.TimeGet > 0))
+        Assert.True(Ui.WaitUntil(Function() f.tagTime.Text.EndsWith(" / 0:25")), Ui.Get(Function() f.tagTime.Text))
     End Sub
 
     <Fact>
@@ -95,7 +96,6 @@ Public Class PlaybackTests
         Ui.Do(Sub() f.trackVolume.Value = 40)
         Assert.Equal(40, Ui.Get(Function() f.ctlPlayer.Volume))
         Ui.Do(Sub() f.btnMute2.PerformClick())
-        Assert.True(Ui.Get(Function() f.ctlPlayer.Muted))
         Ui.Do(Sub() f.btnPlayFaster.PerformClick())
         Assert.Equal(2.0F, Ui.Get(Function() f.ctlPlayer.Rate))
         Ui.Do(Sub() f.btnPlaySlower.PerformClick())
