@@ -85,8 +85,12 @@ Public Class frmAdvOpen
         If NoOfDrives > 0 Then
             ' Drive names look like "D:\"; Remove(1, 2) keeps only the letter, so "D:\" becomes
             ' "D". The NoOfDrives check keeps the "No Drives Detected" placeholder from ever
-            ' reaching EjectCDRom.
-            EjectCDRom(cbDrives.SelectedItem.ToString.Remove(1, 2))
+            ' reaching EjectCDRom. A drive that another program holds is reported, not thrown.
+            Try
+                EjectCDRom(cbDrives.SelectedItem.ToString.Remove(1, 2))
+            Catch ex As IOException
+                MessageBox.Show(ex.Message, "DaltaNo Open Player", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End Try
         End If
     End Sub
 
@@ -160,7 +164,7 @@ Public Class frmAdvOpen
         If cbProtocol.SelectedIndex = 6 Then ' UDP | UDP requires Port & Timeshifting options enabled
             nudPort.Enabled = True
             cbTimeshifting.Enabled = True
-            PlayObject = txtAddress.Text & "@:" & nudPort.Value & " :access-filter=timeshift"
+            PlayObject = txtAddress.Text & "@:" & nudPort.Value & If(cbTimeshifting.Checked, " :access-filter=timeshift", "")
         ElseIf cbProtocol.SelectedIndex = 5 Or cbProtocol.SelectedIndex = 6 Then ' RTP | RTP requires Port options Enabled
             nudPort.Enabled = True
             cbTimeshifting.Enabled = False
@@ -181,7 +185,7 @@ Public Class frmAdvOpen
         If Not cbProtocol.SelectedIndex = -1 And cbProtocol.SelectedIndex = 6 Then ' UDP | UDP requires Port & Timeshifting options enabled
             nudPort.Enabled = True
             cbTimeshifting.Enabled = True
-            PlayObject = txtAddress.Text & "@:" & nudPort.Value & " :access-filter=timeshift"
+            PlayObject = txtAddress.Text & "@:" & nudPort.Value & If(cbTimeshifting.Checked, " :access-filter=timeshift", "")
         ElseIf Not cbProtocol.SelectedIndex = -1 And (cbProtocol.SelectedIndex = 5 Or cbProtocol.SelectedIndex = 6) Then ' RTP | RTP requires Port options Enabled
             nudPort.Enabled = True
             cbTimeshifting.Enabled = False

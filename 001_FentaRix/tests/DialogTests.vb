@@ -122,13 +122,17 @@ Public Class DialogTests
                   dlg.txtAddress.Text = "239.0.0.1"
                   dlg.cbProtocol.SelectedIndex = 6
               End Sub)
-        Assert.Equal("udp://239.0.0.1@:1234 :access-filter=timeshift", Ui.Get(target))
-        Assert.True(Ui.Get(Function() dlg.cbTimeshifting.Enabled))
-        Ui.Do(Sub()
-                  dlg.cbTimeshifting.Checked = True
-                  dlg.cbTimeshifting.Checked = False
-              End Sub)
+        ' Timeshifting is unchecked, so UDP gets no timeshift filter, whether picked or typed.
         Assert.Equal("udp://239.0.0.1@:1234", Ui.Get(target))
+        Assert.True(Ui.Get(Function() dlg.cbTimeshifting.Enabled))
+        Ui.Do(Sub() dlg.cbTimeshifting.Checked = True)
+        Assert.Equal("udp://239.0.0.1@:1234 :access-filter=timeshift", Ui.Get(target))
+        Ui.Do(Sub()
+                  dlg.cbTimeshifting.Checked = False
+                  dlg.txtAddress.Text = "239.0.0.2"
+              End Sub)
+        Assert.Equal("udp://239.0.0.2@:1234", Ui.Get(target))
+        Ui.Do(Sub() dlg.txtAddress.Text = "239.0.0.1")
         Ui.Do(Sub() dlg.cbProtocol.SelectedIndex = 5)
         Assert.Equal("rtp://239.0.0.1@:1234", Ui.Get(target))
         Assert.False(Ui.Get(Function() dlg.cbTimeshifting.Enabled))
