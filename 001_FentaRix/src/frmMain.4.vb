@@ -16,7 +16,8 @@ Partial Public Class frmMain
             Dim scrobble As LastFmLib.Scrobbler.ScrobblerTrack = New LastFmLib.Scrobbler.ScrobblerTrack(api.Result, LastFmLib.Scrobbler.Structs.TrackSource.Player)
             With scrobble
                 .Source = LastFmLib.Scrobbler.Structs.TrackSource.Player
-                .Timestamp = New LastFmLib.General.UnixTime(ctlPlayer.TimeGet)
+                ' The time the track started: now, less the milliseconds already played.
+                .Timestamp = New LastFmLib.General.UnixTime(DateTimeOffset.UtcNow.ToUnixTimeSeconds() - ctlPlayer.TimeGet \ 1000)
                 .Album = InfoTag.Tag.Album
                 ' Always recorded as track 1.
                 .TrackNumber = 1
@@ -32,8 +33,7 @@ Partial Public Class frmMain
     Public Function RunDiscogsAPIFunction(ByVal strURL As String) As String
 
 
-        ' On any failure the exception message and stack trace are returned as the result instead
-        ' of being thrown.
+        ' On any failure Nothing is returned instead of the page, and nothing is thrown.
         Try
             Dim WC As New Net.WebClient
             WC.Headers.Add(Net.HttpRequestHeader.AcceptEncoding, "gzip")
@@ -46,7 +46,7 @@ Partial Public Class frmMain
             reader.Close()
             Return source
         Catch ex As Exception
-            Return ex.Message & vbCrLf & ex.StackTrace
+            Return Nothing
         End Try
 
     End Function

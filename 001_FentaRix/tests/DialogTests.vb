@@ -159,6 +159,8 @@ Public Class DialogTests
         Ui.Do(Sub() f.OpnFile(MakeSong("sc.wav", "Scrob Artist", "Scrob Song")))
         Dim track = Ui.Get(Function() f.GetScrobblerTrack())
         Assert.Equal({"Scrob Artist", "Scrob Song", "Album of Scrob Artist", "1", "Player"}, {track.Artist, track.Title, track.Album, CStr(track.TrackNumber), track.Source.ToString()})
+        ' Stamped with the time the track started, not with its position.
+        Assert.InRange(track.Timestamp.Seconds, DateTimeOffset.UtcNow.ToUnixTimeSeconds() - 60, DateTimeOffset.UtcNow.ToUnixTimeSeconds())
 
         Dim zipped As New MemoryStream
         Using gz As New GZipStream(zipped, CompressionMode.Compress, True)
@@ -170,6 +172,6 @@ Public Class DialogTests
         Assert.Equal("<artist>Scrob Artist</artist>", Ui.Get(Function() f.RunDiscogsAPIFunction(Server.Url & "discogs")))
         Ui.Do(Sub() FentaRix.My.MySettings.Default.MusicBrainzUrl = Server.Url & "mb/{0}")
         Assert.Equal("<artist>Scrob Artist</artist>", Ui.Get(Function() CStr(f.MusicBrainzLookup("Scrob Artist"))))
-        Assert.Contains("404", Ui.Get(Function() f.RunDiscogsAPIFunction(Server.Url & "missing")))
+        Assert.Null(Ui.Get(Function() f.RunDiscogsAPIFunction(Server.Url & "missing")))
     End Sub
 End Class
