@@ -321,11 +321,11 @@ Partial Public Class frmMain
                     If pic.Type = PictureType.FrontCover Then
                         tagArt.Enabled = True
                         tagArt.Visible = True
-                        ' The stream is not closed here, because a Bitmap needs its source stream
-                        ' to stay open for as long as the Bitmap is in use.
+                        ' The streams are not closed here, because a Bitmap needs its source stream
+                        ' to stay open for as long as the Bitmap is in use, so each Bitmap gets its own.
                         Dim arWork As New MemoryStream(pic.Data.Data)
                         tagArt.Image = New System.Drawing.Bitmap(arWork)
-                        niCoverart.Image = New System.Drawing.Bitmap(arWork)
+                        niCoverart.Image = New System.Drawing.Bitmap(New MemoryStream(pic.Data.Data))
                         Exit For
                     End If
                 Next pic
@@ -340,7 +340,7 @@ Partial Public Class frmMain
                         tagArt.Visible = True
                         Dim arWork As New MemoryStream(pic.Data.Data)
                         tagArt.Image = New System.Drawing.Bitmap(arWork)
-                        niCoverart.Image = New System.Drawing.Bitmap(arWork)
+                        niCoverart.Image = New System.Drawing.Bitmap(New MemoryStream(pic.Data.Data))
                         Exit For
                     End If
                 Next pic

@@ -17,10 +17,22 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub OpensAndPlaysATaggedFile()
-        Open(MakeSong("one.wav", "Ann Artist", "First Song"))
+        Dim song As String = MakeSong("one.wav", "Ann Artist", "First Song")
+        Dim cover As New MemoryStream
+        Using art As New Drawing.Bitmap(3, 2)
+            art.Save(cover, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Using tagged As TagLib.File = TagLib.File.Create(song)
+            tagged.Tag.Pictures = {New TagLib.Picture(New TagLib.ByteVector(cover.ToArray()))}
+            tagged.Save()
+        End Using
+        Open(song)
         Assert.True(Playing())
         Assert.Equal("Ann Artist - First Song", Ui.Get(Function() f.tagFilename.Text))
         Assert.Same(f.tabPlayer, Ui.Get(Function() f.tabcMain.SelectedTab))
+        ' The front cover shows in the window and on the tray's Now Playing item.
+        Assert.Equal(New Drawing.Size(3, 2), Ui.Get(Function() f.tagArt.Image.Size))
+        Assert.Equal(New Drawing.Size(3, 2), Ui.Get(Function() f.niCoverart.Image.Size))
         Assert.True(Ui.WaitUntil(Function() f.tagTime.Text.StartsWith("0:01 / 0:04")), Ui.Get(Function() f.tagTime.Text))
     End Sub
 
