@@ -7,11 +7,13 @@ Partial Public Class frmMain
 
 #Region "non-IDE Event Code"
 
-    Public Function VarPtr(ByVal o As Object) As Integer
+    ''' <summary>
+    ''' Pins o and gives its address. It stays pinned until the caller frees h.
+    ''' </summary>
+    Public Function VarPtr(ByVal o As Object, ByRef h As System.Runtime.InteropServices.GCHandle) As Integer
 
-        Dim h As System.Runtime.InteropServices.GCHandle = System.Runtime.InteropServices.GCHandle.Alloc(o, System.Runtime.InteropServices.GCHandleType.Pinned)
+        h = System.Runtime.InteropServices.GCHandle.Alloc(o, System.Runtime.InteropServices.GCHandleType.Pinned)
         VarPtr = h.AddrOfPinnedObject.ToInt32()
-        h.Free()
 
     End Function
 
@@ -34,14 +36,15 @@ Partial Public Class frmMain
 
             Dim sBuffer As String
             Dim udtCDS As COPYDATASTRUCT
+            Dim hBuffer, hCDS As GCHandle
 
             ' In VB "\0" is the two characters backslash and zero, not an escape, so the fields
             ' are split by that literal text. The only real null is the trailing vbNullChar.
             ' CInt(True) is -1, so Abs makes the show flag 1, or 0 for False.
-            sBuffer = "\0Music\0" & Math.Abs(CInt(r_bShow)) & "\0" & r_sTitle & "\0" & r_sArtist & "\0" & r_sAlbum & "\0\0 DaltaNo Open Player" & r_sWMContentID & "\0" & vbNullChar
+            sBuffer = "\0Music\0" & Math.Abs(CInt(r_bShow)) & "\0" & r_sFormat & "\0" & r_sArtist & "\0" & r_sAlbum & "\0" & r_sTitle & "\0 DaltaNo Open Player" & r_sWMContentID & "\0" & vbNullChar
 
             udtCDS.dwData = dwData
-            udtCDS.lpData = VarPtr(sBuffer)
+            udtCDS.lpData = VarPtr(sBuffer, hBuffer)
             ' VB strings are UTF-16, two bytes per character, so a 40-character buffer gives 80
             ' bytes, trailing null included.
             udtCDS.cbData = Len(sBuffer) * 2
@@ -51,8 +54,9 @@ Partial Public Class frmMain
                 ' window of this class in turn. The loop ends when FindWindowEx returns 0, so each
                 ' open messenger window is sent the message once.
                 lHwnd = FindWindowEx(0, lHwnd, "MsnMsgrUIManager", vbNullString)
-                If lHwnd > 0 Then SendMessage(lHwnd, WM_COPYDATA, 0, VarPtr(udtCDS))
+                If lHwnd > 0 Then SendMessage(lHwnd, WM_COPYDATA, 0, VarPtr(udtCDS, hCDS)) : hCDS.Free()
             Loop Until lHwnd = 0
+            hBuffer.Free()
 
         End If
 
