@@ -60,7 +60,7 @@ Public Class frmOptions
         End If
 
         'Settings Cases for Enhanced Audio Control - Stick to Player 
-        If My.Settings.EACStick = True Then cbSticktoPlayer.Checked = True Else If My.Settings.MediaRemote = False Then cbSticktoPlayer.Checked = False
+        If My.Settings.EACStick = True Then cbSticktoPlayer.Checked = True Else If My.Settings.EACStick = False Then cbSticktoPlayer.Checked = False
 
         'Settings Cases for Enhanced Audio Control - Always on Top
         If My.Settings.EacOnTop = True Then cbEAConTop.Checked = True Else If My.Settings.EacOnTop = False Then cbEAConTop.Checked = False
@@ -376,7 +376,7 @@ Public Class frmOptions
             Dim tempStr As String
             ' addon.file holds the name of the file to launch, relative to the add-on's own
             ' folder.
-            tempStr = My.Computer.FileSystem.ReadAllText("addons\" & DiName & "\addon.file")
+            tempStr = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & DiName & "\addon.file")
             MessageBox.Show(DiName & " | " & tempStr & ControlChars.NewLine & "Add-on Verification: OK", "Add-on Test System", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Please install an add-on before pressing this button", "Add-on Test System", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -396,7 +396,8 @@ Public Class frmOptions
                 addonInfo = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & di.Name & "\addon.name")
                 ' The item is added before its folder name is stored, and both advance together,
                 ' so list position and array index always match.
-                lbAddons.Items.Add(addonInfo)
+                ' The list belongs to the dialog's thread, so the item is added there.
+                Me.Invoke(New MethodInvoker(Sub() lbAddons.Items.Add(addonInfo)))
                 diNameArray(id) = di.Name
                 id += 1
             Next
@@ -445,10 +446,10 @@ Public Class frmOptions
             Dim DiName As String
             DiName = diNameArray(lbAddons.SelectedIndex)
             Dim tempStr As String
-            tempStr = My.Computer.FileSystem.ReadAllText("addons\" & DiName & "\addon.file")
+            tempStr = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & DiName & "\addon.file")
             ' Process.Start goes through the shell, so any file type with an associated program
             ' can be launched.
-            Diagnostics.Process.Start("addons\" & DiName & "\" & tempStr)
+            Diagnostics.Process.Start(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & DiName & "\" & tempStr)
         Catch ex As Exception
             MessageBox.Show("Please install an add-on before pressing this button")
         End Try

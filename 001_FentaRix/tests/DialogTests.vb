@@ -74,7 +74,6 @@ Public Class DialogTests
         Directory.CreateDirectory(addons)
         File.WriteAllText(Path.Combine(addons, "addon.name"), "Hello Add-on")
         File.WriteAllText(Path.Combine(addons, "addon.file"), "hello.sh")
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Ui.Do(Sub() FentaRix.My.MyProject.Forms.frmOptions.Dispose())
         Dim opts = OpenOptions()
         Ui.Do(Sub() opts.tabcOptions.SelectedTab = opts.tabAddons)
