@@ -19,13 +19,13 @@ Public NotInheritable Class frmAbout
         txtCopyright.Text = My.Application.Info.Copyright
         MPlay = 0
 
-        If Not CBool(CStr(CheckConn.IsConnected)) Then
+        Dim Connected As Boolean = CBool(CStr(CheckConn.IsConnected))
+        If Not Connected Then
             wbAds.Visible = False
         End If
 
-        ' This runs after the connection check, so the setting alone decides whether the advert
-        ' shows.
-        If My.Settings.AdvertDisable = False Then
+        ' The advert shows only when it is enabled and the connection check passed.
+        If My.Settings.AdvertDisable = False And Connected Then
             wbAds.Visible = True
         ElseIf My.Settings.AdvertDisable = True Then
             wbAds.Visible = False
@@ -67,11 +67,11 @@ Public NotInheritable Class frmAbout
     End Sub
 
     ''' <summary>
-    ''' Stops the loop whenever the form loses focus. MPlay keeps its value, so if the loop was
-    ''' playing, the next logo click only calls Stop again.
+    ''' Stops the loop whenever the form loses focus, so the next logo click plays it again.
     ''' </summary>
     Private Sub frmAbout_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
         My.Computer.Audio.Stop()
+        MPlay = 0
 
     End Sub
 

@@ -206,10 +206,11 @@ Partial Public Class frmMain
     Private Sub wbAutoUpdate_Navigated(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles wbAutoUpdate.Navigated
 
 
-        ' This is a string comparison, so order follows characters, not version numbers.
+        ' Versions are compared part by part; a page that holds no version shows no dialog.
         ' LastUpdate is stamped whether or not the dialog is shown, so the next check waits a full
         ' UpdateInterval.
-        If aUpdate < wbAutoUpdate.DocumentText Then
+        Dim RemoteVersion As Version = Nothing
+        If Version.TryParse(wbAutoUpdate.DocumentText.Trim, RemoteVersion) AndAlso New Version(aUpdate) < RemoteVersion Then
             frmRalveDor.ShowDialog()
         End If
         'Writes the LastUpdate setting
