@@ -6,8 +6,6 @@ Imports System.Configuration
 Imports System.Xml.Serialization
 Imports System.IO
 Imports TagLib
-Imports LastFmApi
-Imports ColorSlider
 
 Partial Public Class frmMain
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
