@@ -19,7 +19,7 @@ Public NotInheritable Class frmAbout
         txtCopyright.Text = My.Application.Info.Copyright
         MPlay = 0
 
-        Dim Connected As Boolean = CBool(CStr(CheckConn.IsConnected))
+        Dim Connected As Boolean = CheckConn.IsConnected
         If Not Connected Then
             wbAds.Visible = False
         End If
@@ -85,7 +85,7 @@ Public NotInheritable Class frmAbout
     End Sub
 
     Private Sub imgGold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgGold.Click
-        If Not CBool(CStr(CheckConn.IsConnected)) Then
+        If Not CheckConn.IsConnected Then
             Dim msgbox As New VDialog
             With msgbox
                 .WindowTitle = "No Internet Connection"
@@ -98,7 +98,7 @@ Public NotInheritable Class frmAbout
                 .Sound = VDialogSound.Error
                 .Show()
             End With
-        ElseIf CBool(CStr(CheckConn.IsConnected)) Then
+        ElseIf CheckConn.IsConnected Then
             frmMSC.ShowDialog()
         End If
 

@@ -125,12 +125,11 @@ Public Class frmAdvOpen
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
         ' This sub opens a file browser dialog box and the user can select the drive they want
-        Dim DiscBrowseResults As Integer = DiscBrowse.ShowDialog()
+        Dim DiscBrowseResults As DialogResult = DiscBrowse.ShowDialog()
 
-        ' 2 is DialogResult.Cancel. Any other result takes the chosen folder, such as a VIDEO_TS
-        ' directory, as the play object. The combo box shows it, but its selected item is
-        ' unchanged.
-        If DiscBrowseResults <> 2 Then
+        ' Any result but Cancel takes the chosen folder, such as a VIDEO_TS directory, as the play
+        ' object. The combo box shows it, but its selected item is unchanged.
+        If DiscBrowseResults <> Windows.Forms.DialogResult.Cancel Then
             cbDrives.Text = DiscBrowse.SelectedPath
             PlayObject = DiscBrowse.SelectedPath
         End If

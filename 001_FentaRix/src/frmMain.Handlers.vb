@@ -79,7 +79,7 @@ Partial Public Class frmMain
 
 
         'Checks for updates
-        If My.Settings.AutoUpdate = True AndAlso MyNextCheck <= SystemTD AndAlso CBool(CStr(CheckConn.IsConnected())) = True Then
+        If My.Settings.AutoUpdate = True AndAlso MyNextCheck <= SystemTD AndAlso CheckConn.IsConnected() = True Then
             ' The random id makes each request URL different, so a cached reply is not reused.
             ' Next's upper bound is exclusive, so the id runs from 1000000 to 999999998.
             wbAutoUpdate.Navigate("http://update.example/mediaapp/update/version/?id=" & RandomClass.Next(1000000, 999999999))
@@ -132,7 +132,7 @@ Partial Public Class frmMain
 
             'Runs the Splash screen if /skipnetcheck is not passed
             If My.Application.CommandLineArgs.Contains("/skipnetcheck") = True Then
-            ElseIf CBool(CStr(CheckConn.IsConnected())) = False Then
+            ElseIf CheckConn.IsConnected() = False Then
                 frmInternetload.ShowDialog()
                 wbAds.Visible = False
             End If
@@ -322,8 +322,7 @@ Partial Public Class frmMain
                         tagArt.Visible = True
                         ' The streams are not closed here, because a Bitmap needs its source stream
                         ' to stay open for as long as the Bitmap is in use, so each Bitmap gets its own.
-                        Dim arWork As New MemoryStream(pic.Data.Data)
-                        tagArt.Image = New System.Drawing.Bitmap(arWork)
+                        tagArt.Image = New System.Drawing.Bitmap(New MemoryStream(pic.Data.Data))
                         niCoverart.Image = New System.Drawing.Bitmap(New MemoryStream(pic.Data.Data))
                         Exit For
                     End If
@@ -337,8 +336,7 @@ Partial Public Class frmMain
                     If pic.Type = PictureType.FrontCover Then
                         tagArt.Enabled = True
                         tagArt.Visible = True
-                        Dim arWork As New MemoryStream(pic.Data.Data)
-                        tagArt.Image = New System.Drawing.Bitmap(arWork)
+                        tagArt.Image = New System.Drawing.Bitmap(New MemoryStream(pic.Data.Data))
                         niCoverart.Image = New System.Drawing.Bitmap(New MemoryStream(pic.Data.Data))
                         Exit For
                     End If
@@ -375,7 +373,7 @@ Partial Public Class frmMain
 
                 ' When offline, streaming playback is paused and the label shows why instead of
                 ' the track name.
-                If CBool(CStr(CheckConn.IsConnected())) = False Then
+                If CheckConn.IsConnected() = False Then
                     ctlPlayer.Pause()
                     tagFilename.Text = "Streaming Content - No internet connection detected"
                     imgStreamimg.Enabled = False
@@ -387,7 +385,7 @@ Partial Public Class frmMain
                 imgStreamimg.Visible = True
                 tagFilename.Text = "Streaming Content - " & TrackName
 
-                If CBool(CStr(CheckConn.IsConnected())) = False Then
+                If CheckConn.IsConnected() = False Then
                     ctlPlayer.Pause()
                     tagFilename.Text = "Streaming Content - No internet connection detected"
                     imgStreamimg.Enabled = False
