@@ -288,7 +288,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter
+    Private Sub tabPodcasts_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter
 
         ' 526 is the tall layout with room for video; 195 is the compact audio-only height.
         Me.Size = New System.Drawing.Size(617, 526)

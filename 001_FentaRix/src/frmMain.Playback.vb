@@ -93,11 +93,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnOpenFolderMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFolderMenu.Click
-        Dim frm As Integer = diaOpenFolder.ShowDialog
+        Dim FolderResult As DialogResult = diaOpenFolder.ShowDialog
 
         ' Only Cancel aborts. Any other result sets PlayFolder before OpnFile runs, so the flag is
         ' already in effect during that call.
-        If frm = System.Windows.Forms.DialogResult.Cancel Then
+        If FolderResult = System.Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         Else
             PlayFolder = True

@@ -116,7 +116,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public noCoverArt As Object = My.Resources.resNocoverartwhite
 
-    'Diagnosther
+    'Today's year and month digits, e.g. 202612; the update check counts from these
     Private SystemTD As Long = My.Computer.Clock.LocalTime.Year & My.Computer.Clock.LocalTime.Month
     ''' <summary>
     ''' A single Random is kept for the form. On .NET Framework, new instances created in quick
