@@ -8,8 +8,6 @@ namespace RalveDorr.My
     using System.ComponentModel;
     using System.Configuration;
     using System.Diagnostics;
-    using System.Runtime.CompilerServices;
-    using System.Threading;
 
     [EditorBrowsable(EditorBrowsableState.Advanced), GeneratedCode("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "9.0.0.0")]
     internal sealed class MySettings : ApplicationSettingsBase
@@ -20,7 +18,7 @@ namespace RalveDorr.My
         /// several threads is serialized.
         /// </summary>
         private static MySettings defaultInstance = ((MySettings) SettingsBase.Synchronized(new MySettings()));
-        private static object addedHandlerLockObject = RuntimeHelpers.GetObjectValue(new object());
+        private static object addedHandlerLockObject = new object();
 
         public MySettings()
         {
@@ -53,22 +51,15 @@ namespace RalveDorr.My
                 // and the locked check stops two threads from both subscribing.
                 if (!addedHandler)
                 {
-                    object addedHandlerLockObject = RalveDorr.My.MySettings.addedHandlerLockObject;
-                    ObjectFlowControl.CheckForSyncLockOnValueType(addedHandlerLockObject);
-                    Monitor.Enter(addedHandlerLockObject);
-                    try
+                    lock (addedHandlerLockObject)
                     {
                         if (!addedHandler)
                         {
                             // Subscribing once to Shutdown makes settings save on exit; a second
                             // subscription would save twice.
-                            MyProject.Application.Shutdown += new ShutdownEventHandler(RalveDorr.My.MySettings.AutoSaveSettings);
+                            MyProject.Application.Shutdown += new ShutdownEventHandler(AutoSaveSettings);
                             addedHandler = true;
                         }
-                    }
-                    finally
-                    {
-                        Monitor.Exit(addedHandlerLockObject);
                     }
                 }
                 return defaultInstance;

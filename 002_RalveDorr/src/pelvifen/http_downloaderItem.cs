@@ -1,7 +1,6 @@
 namespace RalveDorr.pelvifen
 {
     using RalveDorr.My;
-    using Microsoft.VisualBasic.CompilerServices;
     using Microsoft.VisualBasic;
     using System;
     using System.ComponentModel;
@@ -36,7 +35,7 @@ namespace RalveDorr.pelvifen
                     this._Filename = strArray[Information.UBound(strArray, 1)];
                     // The query value keeps caches from serving an old copy; Filename is taken
                     // before it is appended, so it never carries the query.
-                    this._UrlToDownload = value + "?id=" + Conversions.ToString(MyProject.Forms.updater.randomValue);
+                    this._UrlToDownload = value + "?id=" + MyProject.Forms.updater.randomValue;
                 }
                 else
                 {
