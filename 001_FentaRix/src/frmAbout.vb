@@ -42,8 +42,7 @@ Public NotInheritable Class frmAbout
         My.Computer.Audio.Stop()
         ' If msinfo32.exe cannot be started, Process.Start throws and the warning below is shown.
         Try
-            ' SI is declared as Object, so WindowStyle is set by late binding.
-            Dim SI As Object = New System.Diagnostics.ProcessStartInfo("msinfo32.exe")
+            Dim SI As New System.Diagnostics.ProcessStartInfo("msinfo32.exe")
             SI.WindowStyle = ProcessWindowStyle.Normal
             System.Diagnostics.Process.Start(SI)
 

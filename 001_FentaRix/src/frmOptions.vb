@@ -412,7 +412,7 @@ Public Class frmOptions
             My.Settings.Save()
         ElseIf cbSendErrorReport.Checked = False Then
             ' The default button is Yes, which keeps reporting on.
-            Dim response As Integer = MessageBox.Show("During the Beta period please leave Error Reporting enabled" & Chr(13) & Chr(10) & _
+            Dim response As DialogResult = MessageBox.Show("During the Beta period please leave Error Reporting enabled" & Chr(13) & Chr(10) & _
                                                       "Press Yes to Keep Error Repoting enabled" & Chr(13) & Chr(10) & _
                                                       "Press No to Disable Error Repoting", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
 
