@@ -31,7 +31,6 @@ Partial Public Class frmMain
         ' Nothing is sent unless the WLMi setting is on.
         If My.Settings.WLMi = True Then
 
-            Const WM_COPYDATA As Integer = &H4A
             Const dwData As Integer = &H547
 
             Dim sBuffer As String
