@@ -298,13 +298,9 @@ Partial Public Class frmMain
         If ctlPlayer.IsPlaying = True Then
 
             Dim CaFilename As String
-            ' The command-line argument is used only when exactly one was passed; otherwise the
-            ' file last chosen in the open dialog decides the layout.
-            If My.Application.CommandLineArgs.Count = 1 Then
-                CaFilename = My.Application.CommandLineArgs(0).ToLower
-            Else
-                CaFilename = diaOpenFile.FileName.ToLower
-            End If
+            ' OpnFile leaves the file it opened, also one from the command line, in the open
+            ' dialog; that file decides the layout.
+            CaFilename = diaOpenFile.FileName.ToLower
 
             Dim isaudio As Boolean = CaFilename.EndsWith("mp3") OrElse CaFilename.EndsWith("wma") OrElse CaFilename.EndsWith("m4a") OrElse CaFilename.EndsWith("m4b") OrElse CaFilename.EndsWith("m4p") OrElse CaFilename.EndsWith("wav") OrElse CaFilename.EndsWith("ogg") OrElse CaFilename.EndsWith("aac") OrElse CaFilename.EndsWith("aiff") OrElse CaFilename.EndsWith("mka") OrElse CaFilename.EndsWith("flac") OrElse CaFilename.EndsWith("ac3")
             ' Only .avi counts as video here; every other extension falls through to the TrackName

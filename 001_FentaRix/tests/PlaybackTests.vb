@@ -93,6 +93,24 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub AStreamAfterAOneFileStartPlaysInTheTallLayout()
+        ' Started with one file, as a file manager or a second start gives it.
+        Dim song As String = MakeSong("c.wav", "Ann Artist", "Start Song")
+        Dim commandLine = GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ' My.Application is one for each thread: the window reads the UI thread's.
+        Ui.Do(Sub() commandLine.SetValue(FentaRix.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({song})))
+        Try
+            Open(song)
+            Assert.Equal(195, Ui.Get(Function() f.Height))
+            Server.Pages("/stream/c.wav") = File.ReadAllBytes(MakeSong("c.wav", "Net Artist", "Net Song"))
+            Open(Server.Url & "stream/c.wav")
+            Assert.Equal(526, Ui.Get(Function() f.Height))
+        Finally
+            Ui.Do(Sub() commandLine.SetValue(FentaRix.My.MyProject.Application, Nothing))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnUnreadableFileSaysSoAndDoesNotPlay()
         Dim bad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mp3")
         File.WriteAllBytes(bad, New Byte(4000) {})
