@@ -5,10 +5,7 @@ Public Class PlaybackTests
     Private ReadOnly f As FentaRix.frmMain = MainWindow()
 
     Private Sub Open(ByVal target As String)
-        Ui.Do(Sub()
-                  f.diaOpenFile.FileName = target
-                  f.OpnFile(target)
-              End Sub)
+        Ui.Do(Sub() f.OpnFile(target))
     End Sub
 
     Private Function Playing() As Boolean
