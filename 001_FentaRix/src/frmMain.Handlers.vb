@@ -308,6 +308,8 @@ Partial Public Class frmMain
             Dim isvideo As Boolean = CaFilename.EndsWith("avi")
             If isaudio = True Then
                 Me.Size = New System.Drawing.Size(617, 195)
+                ' TagLib reads no tags from some of these, such as .ac3; OpnFile has shown the file's name.
+                If InfoTag Is Nothing Then Exit Sub
                 tagFilename.Text = InfoTag.Tag.FirstPerformer & " - " & InfoTag.Tag.Title
                 Me.SetMusicInfo(InfoTag.Tag.Title, InfoTag.Tag.FirstPerformer, InfoTag.Tag.FirstPerformer & " - " & InfoTag.Tag.Title)
                 Dim pic As IPicture

@@ -108,6 +108,17 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub AnAudioFileWithoutTagLibSupportPlaysUnderItsName()
+        ' TagLib reads no .ac3 file, which the Player tab counts as audio.
+        Dim song As String = MakeSong("d.wav", "Ann Artist", "Ac3 Song")
+        File.Move(song, Path.ChangeExtension(song, ".ac3"))
+        Open(Path.ChangeExtension(song, ".ac3"))
+        Assert.True(Playing())
+        Assert.Equal("d.ac3", Ui.Get(Function() f.tagFilename.Text))
+        Assert.Equal(195, Ui.Get(Function() f.Height))
+    End Sub
+
+    <Fact>
     Public Sub AnUnreadableFileSaysSoAndDoesNotPlay()
         Dim bad As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".mp3")
         File.WriteAllBytes(bad, New Byte(4000) {})
